@@ -1,0 +1,2 @@
+Public Class frmhandbuch
+End Class
