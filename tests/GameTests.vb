@@ -92,10 +92,12 @@ Public Class GameTests
         Assert.Contains("A-W49", Forms.frmhandbuch.Label1.Text)
     End Sub
 
-    <Fact>
-    Public Sub NumPad_481LightsItsIndicator()
+    <Theory>
+    <InlineData("481")>
+    <InlineData("48481")>
+    Public Sub NumPad_481LightsItsIndicatorAnd4StartsTheSequenceOver(keys As String)
         Dim level = StartLevel()
-        Press(level, "481")
+        Press(level, keys)
         Assert.True(Lime(level.PictureBox2))
         Assert.False(level.PictureBox6.Visible)
     End Sub
@@ -176,14 +178,6 @@ Public Class GameTests
         Assert.False(Lime(level.PictureBox2) Or Lime(level.PictureBox4) Or Lime(level.PictureBox5))
         Fire(level.countdown, "OnTick")
         Assert.Equal("299", level.Label2.Text)
-    End Sub
-
-    <Fact>
-    Public Sub NumPad_4StartsTheSequenceOver()
-        Dim level = StartLevel()
-        Press(level, "48481")
-        Assert.True(Lime(level.PictureBox2))
-        Assert.False(level.PictureBox6.Visible)
     End Sub
 
     <Theory>
