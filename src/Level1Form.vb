@@ -46,6 +46,8 @@ Public Class Level1Form
         If id1 = 1 Then
             id1 = 2
         Else
+            check.Stop()
+            countdown.Stop()
             frmhandbuch.Close()
             My.Computer.Audio.Stop()
             Me.PictureBox6.BringToFront()
@@ -63,6 +65,8 @@ Public Class Level1Form
             Me.PictureBox2.BackColor = Color.Lime
             Me.Timer1.Start()
         Else
+            check.Stop()
+            countdown.Stop()
             frmhandbuch.Close()
             My.Computer.Audio.Stop()
             Me.PictureBox6.BringToFront()
@@ -82,8 +86,9 @@ Public Class Level1Form
             Me.PictureBox6.Visible = True
             Me.Timer2.Start()
             My.Computer.Audio.Play(My.Resources.time_out, AudioPlayMode.Background)
-            ' Stopping here lets the zero check fire once.
+            ' Stopping here lets the zero check fire once, and no win check follows the loss.
             countdown.Stop()
+            check.Stop()
         End If
     End Sub
 
@@ -126,6 +131,8 @@ Public Class Level1Form
             Me.Timer1.Start()
         Else
 
+            check.Stop()
+            countdown.Stop()
             frmhandbuch.Close()
             My.Computer.Audio.Stop()
             Me.PictureBox6.BringToFront()
@@ -136,6 +143,8 @@ Public Class Level1Form
     End Sub
 
     Private Sub btnnum5_Click(sender As Object, e As EventArgs) Handles NumPadFiveButton.Click
+        check.Stop()
+        countdown.Stop()
         frmhandbuch.Close()
         My.Computer.Audio.Stop()
         Me.PictureBox6.BringToFront()
@@ -145,6 +154,8 @@ Public Class Level1Form
     End Sub
 
     Private Sub btnnum2_Click(sender As Object, e As EventArgs) Handles NumPadTwoButton.Click
+        check.Stop()
+        countdown.Stop()
         frmhandbuch.Close()
         My.Computer.Audio.Stop()
         Me.PictureBox6.BringToFront()
@@ -154,6 +165,8 @@ Public Class Level1Form
     End Sub
 
     Private Sub btnnum6_Click(sender As Object, e As EventArgs) Handles NumPadSixButton.Click
+        check.Stop()
+        countdown.Stop()
         frmhandbuch.Close()
         My.Computer.Audio.Stop()
         Me.PictureBox6.BringToFront()
@@ -163,6 +176,8 @@ Public Class Level1Form
     End Sub
 
     Private Sub btnnum7_Click(sender As Object, e As EventArgs) Handles NumPadSevenButton.Click
+        check.Stop()
+        countdown.Stop()
         frmhandbuch.Close()
         My.Computer.Audio.Stop()
         Me.PictureBox6.BringToFront()
@@ -172,6 +187,8 @@ Public Class Level1Form
     End Sub
 
     Private Sub btnnum9_Click(sender As Object, e As EventArgs) Handles NumPadNineButton.Click
+        check.Stop()
+        countdown.Stop()
         frmhandbuch.Close()
         My.Computer.Audio.Stop()
         Me.PictureBox6.BringToFront()

@@ -31,6 +31,8 @@ Public Class GameTests
         Assert.True(level.PictureBox6.Visible)
         Assert.True(level.Timer2.Enabled)
         Assert.False(level.Label1.Visible)
+        Assert.False(level.countdown.Enabled)
+        Assert.False(level.check.Enabled)
     End Sub
 
     Private Function WinLevel() As Level1Form
