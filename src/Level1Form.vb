@@ -4,7 +4,7 @@ Public Class Level1Form
     ''' Keypad progress: 0 none, 1 after 4, 2 after 4-8. Only 1 pressed at 2 completes 4-8-1 and
     ''' resets it to 0.
     ''' </summary>
-    Dim id1 As Integer = 0
+    Dim numPadProgress As Integer = 0
     ''' <summary>
     ''' Seconds left. At the 1000 ms countdown interval, 300 gives five minutes, and the label shows
     ''' the raw number, e.g. 299, not mm:ss.
@@ -20,7 +20,7 @@ Public Class Level1Form
     End Sub
 
     ''' <summary>
-    ''' Key 3 lights the Button Case indicator and leaves id1 unchanged.
+    ''' Key 3 lights the Button Case indicator and leaves numPadProgress unchanged.
     ''' </summary>
     Private Sub btnnum3_Click(sender As Object, e As EventArgs) Handles NumPadThreeButton.Click
         My.Computer.Audio.Stop()
@@ -39,12 +39,12 @@ Public Class Level1Form
 
     Private Sub btnnum4_Click(sender As Object, e As EventArgs) Handles NumPadFourButton.Click
         ' Pressing 4 again at any step restarts the sequence at 1 without a penalty.
-        id1 = 1
+        numPadProgress = 1
     End Sub
 
     Private Sub btnnum8_Click(sender As Object, e As EventArgs) Handles NumPadEightButton.Click
-        If id1 = 1 Then
-            id1 = 2
+        If numPadProgress = 1 Then
+            numPadProgress = 2
         Else
             check.Stop()
             countdown.Stop()
@@ -58,8 +58,8 @@ Public Class Level1Form
     End Sub
 
     Private Sub btnnum1_Click(sender As Object, e As EventArgs) Handles NumPadOneButton.Click
-        If id1 = 2 Then
-            id1 = 0
+        If numPadProgress = 2 Then
+            numPadProgress = 0
             My.Computer.Audio.Stop()
             My.Computer.Audio.Play(My.Resources.buzzersound, AudioPlayMode.Background)
             Me.PictureBox2.BackColor = Color.Lime
