@@ -113,7 +113,7 @@ Public Class Level1Form
             My.Computer.Audio.Stop()
             Me.PictureBox6.BringToFront()
             Me.PictureBox6.Visible = True
-            Me.Label1.Text = "           Gewonnen" & Chr(13) & Chr(10) & "Du hast die Bombe entschärft"
+            Me.Label1.Text = "           Gewonnen" & vbCrLf & "Du hast die Bombe entschärft"
             Me.Label1.BringToFront()
             ' Unlocks the next level.
             My.Settings.aivlvl2 = True
